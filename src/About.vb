@@ -4,7 +4,7 @@ Public Class About
     Private Sub iconBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles clickToCloseLabel.Click, Me.Click, iconBox.Click, versionLabel.Click, aboutInfo.Click
         ' The form has no border or close box, so these clicks dismiss it. Clicking the links or
         ' the group box frame does not close it.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     'Open the DexCalc site link on click
