@@ -397,8 +397,9 @@ Public Class Main
     ''' wipes the chart, so callers redraw it after resizing or switching tabs.
     ''' </summary>
     Public Sub drawRectangle(ByVal color As Color, ByVal penSize As Integer, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer)
-        Dim rectanglePen As Pen = New Pen(color, penSize)
-        Me.CreateGraphics().DrawRectangle(rectanglePen, x, y, width, height)
+        Using rectanglePen As Pen = New Pen(color, penSize), formGraphics As Graphics = Me.CreateGraphics()
+            formGraphics.DrawRectangle(rectanglePen, x, y, width, height)
+        End Using
         tabControl.SendToBack()
         Application.DoEvents()
     End Sub
