@@ -79,11 +79,10 @@ Public Class Main
                 doseLabel.ForeColor = Color.Crimson
             End If
 
-            If iWantBox.Enabled = False Then
-                plateauBar.Value = 0
-                plateauLabel.Text = "None"
-                plateauLabel.ForeColor = SystemColors.ControlText
-            End If
+        Else
+            plateauBar.Value = 0
+            plateauLabel.Text = "None"
+            plateauLabel.ForeColor = SystemColors.ControlText
         End If
         Application.DoEvents()
     End Sub
