@@ -17,7 +17,7 @@ Public Class Main
         End Get
     End Property
     Private Sub refreshPage()
-        If mgDexBox.Text <> "" And mLSyrOrPillBox.Text <> "" Then
+        If mgDexBox.Text <> "" And mLSyrOrPillBox.Text <> "" AndAlso CDbl(mLSyrOrPillBox.Text) <> 0 Then
             ' Strength per unit, e.g. 15 mg per 5 mL gives 3 and shows "3:1". In pill mode the
             ' divisor is fixed at 1, so this is mg per pill.
             Dim ratio As Decimal = CDbl(mgDexBox.Text) / CDbl(mLSyrOrPillBox.Text)
@@ -121,9 +121,9 @@ Public Class Main
     End Sub
 
     Private Sub enableDisableDosage()
-        ' If either strength field is empty or not numeric, the dose box and slider are cleared,
-        ' reset to 0 and locked.
-        If mgDexBox.Text <> "" And mLSyrOrPillBox.Text <> "" And IsNumeric(mgDexBox.Text) And IsNumeric(mLSyrOrPillBox.Text) Then
+        ' If either strength field is empty, not numeric or zero, the dose box and slider are
+        ' cleared, reset to 0 and locked.
+        If mgDexBox.Text <> "" And mLSyrOrPillBox.Text <> "" And IsNumeric(mgDexBox.Text) And IsNumeric(mLSyrOrPillBox.Text) AndAlso CDbl(mgDexBox.Text) <> 0 AndAlso CDbl(mLSyrOrPillBox.Text) <> 0 Then
             iWantBox.Enabled = True
             plateauTrack.Enabled = True
         Else
@@ -136,9 +136,9 @@ Public Class Main
     End Sub
 
     Private Sub mgDexBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mgDexBox.TextChanged
-        ' A literal "0" is rejected because the strength is a divisor in the ratio and in
-        ' calculateResult.
-        If (IsNumeric(mgDexBox.Text) = False And mgDexBox.Text <> "") Or mgDexBox.Text = "0" Then
+        ' A zero is let through so that a strength such as 0.5 can be typed; it divides the dose in
+        ' calculateResult, so enableDisableDosage treats it as not filled.
+        If IsNumeric(mgDexBox.Text) = False And mgDexBox.Text <> "" Then
             MsgBox("Please enter a real number.", MsgBoxStyle.Information, "")
             mgDexBox.Text = ""
             refreshPage()
@@ -152,8 +152,9 @@ Public Class Main
     End Sub
 
     Private Sub mLSyrOrPillBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mLSyrOrPillBox.TextChanged
-        ' A literal "0" is rejected because this value divides the strength.
-        If (IsNumeric(mLSyrOrPillBox.Text) = False And mLSyrOrPillBox.Text <> "") Or mLSyrOrPillBox.Text = "0" Then
+        ' A zero is let through so that a volume such as 0.5 can be typed; it divides the strength,
+        ' so refreshPage and enableDisableDosage treat it as not filled.
+        If IsNumeric(mLSyrOrPillBox.Text) = False And mLSyrOrPillBox.Text <> "" Then
             MsgBox("Please enter a real non-zero number.", MsgBoxStyle.Information, "")
             mLSyrOrPillBox.Text = ""
             refreshPage()

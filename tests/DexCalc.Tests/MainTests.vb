@@ -93,7 +93,7 @@ Public Class MainTests
     Public Sub ChecksShowAMessageAndEmptyTheBox()
         main.mgDexBox.Text = "15"
         main.mLSyrOrPillBox.Text = "5"
-        For Each entry In {(main.iWantBox, "x"), (main.mgDexBox, "abc"), (main.mLSyrOrPillBox, "0"), (main.bodyWeightBox, "0")}
+        For Each entry In {(main.iWantBox, "x"), (main.mgDexBox, "abc"), (main.mLSyrOrPillBox, "-"), (main.bodyWeightBox, "0")}
             Dim box = entry.Item1
             Dim shown = CloseModals(Sub() box.Text = entry.Item2, Sub(f) f.Close())
             Assert.Single(shown)
