@@ -404,7 +404,7 @@ Public Class Main
         Application.DoEvents()
     End Sub
 
-    Private Sub doseRangeByWeight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabControl.SelectedIndexChanged
+    Private Sub tabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabControl.SelectedIndexChanged
         ' Leaving for the first tab collapses the form and erases the chart area.
         If tabControl.SelectedIndex = 0 Then
             Me.Height = 354
