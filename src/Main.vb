@@ -142,9 +142,6 @@ Public Class Main
             MsgBox("Please enter a real number.", MsgBoxStyle.Information, "")
             mgDexBox.Text = ""
             refreshPage()
-            plateauBar.Value = 0
-            plateauLabel.Text = "None"
-            plateauLabel.ForeColor = SystemColors.ControlText
             Application.DoEvents()
             Return
         End If
@@ -158,9 +155,6 @@ Public Class Main
             MsgBox("Please enter a real non-zero number.", MsgBoxStyle.Information, "")
             mLSyrOrPillBox.Text = ""
             refreshPage()
-            plateauBar.Value = 0
-            plateauLabel.Text = "None"
-            plateauLabel.ForeColor = SystemColors.ControlText
             Application.DoEvents()
             Return
         End If
